@@ -41,6 +41,8 @@ Partial Class Form5
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button8 = New System.Windows.Forms.Button()
         Me.Button11 = New System.Windows.Forms.Button()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.Button33 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'WebBrowser1
@@ -210,11 +212,31 @@ Partial Class Form5
         Me.Button11.Text = "Маруся FM"
         Me.Button11.UseVisualStyleBackColor = True
         '
+        'Button33
+        '
+        Me.Button33.Location = New System.Drawing.Point(75, 489)
+        Me.Button33.Name = "Button33"
+        Me.Button33.Size = New System.Drawing.Size(224, 25)
+        Me.Button33.TabIndex = 55
+        Me.Button33.Text = "Дорожное Радио"
+        Me.Button33.UseVisualStyleBackColor = True
+        '
+        'Button9
+        '
+        Me.Button9.Location = New System.Drawing.Point(75, 520)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Size = New System.Drawing.Size(224, 25)
+        Me.Button9.TabIndex = 9
+        Me.Button9.Text = "Радио Шоколад"
+        Me.Button9.UseVisualStyleBackColor = True
+        '
         'Form5
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(384, 497)
+        Me.ClientSize = New System.Drawing.Size(384, 563)
+        Me.Controls.Add(Me.Button9)
+        Me.Controls.Add(Me.Button33)
         Me.Controls.Add(Me.Button11)
         Me.Controls.Add(Me.Button8)
         Me.Controls.Add(Me.Button3)
