@@ -7,6 +7,9 @@ Module Jobs
         Application.DoEvents()
         Check(Forms.Form1.Text.StartsWith("Vkontakte Online"), "Form1 title")
         Check(Forms.Form1.NotifyIcon1.Icon IsNot Nothing, "tray icon")
+    End Sub
+
+    Sub Menu()
         Forms.Form1.РадиоToolStripMenuItem.PerformClick()
         Check(Forms.Form5.Visible, "radio opened from the menu")
         Forms.Form1.МоиСообщенияToolStripMenuItem.PerformClick()
@@ -77,11 +80,15 @@ Module Jobs
         f.Close()
     End Sub
 
-    Sub IdAndLink()
+    Sub MyId()
         Forms.Form10.id = "777"
         Forms.Form7.Show()
         Forms.Form7.МойIDToolStripMenuItem.PerformClick()
         Check(Forms.Form22.Visible AndAlso Forms.Form22.Label1.Text.Contains("777"), "Form22 shows the id")
+    End Sub
+
+    Sub CurrentLink()
+        Forms.Form7.Show()
         ' Mono's engineless browser has no Url, so only the opening of Form23 is checked here.
         Try
             Forms.Form7.ТекущаяСсылкаToolStripMenuItem.PerformClick()
@@ -90,7 +97,7 @@ Module Jobs
         Check(Forms.Form23.Visible AndAlso Forms.Form23.Text = "Текущая ссылка", "Form23 opened")
     End Sub
 
-    Sub Proxy()
+    Sub ProxySet()
         Dim f = Forms.Form14
         f.Show()
         Check(f.cmbConn.Items.Contains("LAN") AndAlso f.cmbConn.Items.Count >= 2, "connections listed")
@@ -101,6 +108,7 @@ Module Jobs
         f.textPort.Text = "3128"
         f.OK_Button.PerformClick()
         Dim key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(settings)
+        Check(File.ReadAllText(Application.StartupPath + "\proxy.xml").Contains("3128"), "proxy.xml written")
         Check(CInt(key.GetValue("ProxyEnable")) = 1 AndAlso CStr(key.GetValue("ProxyServer")) = "127.0.0.1:3128", "LAN proxy set")
         Forms.Form14 = Nothing
         f = Forms.Form14
@@ -111,12 +119,19 @@ Module Jobs
         f.OK_Button.PerformClick()
         Dim blob = CType(Microsoft.Win32.Registry.CurrentUser.OpenSubKey(settings & "\Connections").GetValue(dialup), Byte())
         Check(blob(8) = 3 AndAlso Encoding.ASCII.GetString(blob, 16, 14) = "127.0.0.1:3128", "connection proxy set")
+    End Sub
+
+    Sub ProxyRemove()
+        Dim settings = "Software\Microsoft\Windows\CurrentVersion\Internet Settings"
+        Dim f As Form14
         Forms.Form14 = Nothing
         f = Forms.Form14
         f.Show()
         f.cmbConn.Text = "LAN"
         f.checkProxy.Checked = False
+        f.textPort.Text = ""
         f.OK_Button.PerformClick()
+        Check(File.ReadAllText(Application.StartupPath + "\proxy.xml").Contains("<proxy_checked>False"), "proxy.xml records the proxy off")
         Check(CInt(Microsoft.Win32.Registry.CurrentUser.OpenSubKey(settings).GetValue("ProxyEnable")) = 0, "LAN proxy removed")
     End Sub
 End Module

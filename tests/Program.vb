@@ -45,14 +45,18 @@ Module Program
 
     <STAThread()>
     Sub Main()
-        Run("start shows Form1 and its menu opens a screen", AddressOf Jobs.Start)
+        Run("start shows Form1 with its tray icon", AddressOf Jobs.Start)
+        Run("menu opens radio and messages", AddressOf Jobs.Menu)
         Run("radio help text and station button", AddressOf Jobs.Radio)
         Run("messages load, read and save", AddressOf Jobs.Messages)
         Run("quick links take digits only", AddressOf Jobs.QuickLinks)
         Run("anonymizer on and off", AddressOf Jobs.Anonymizer)
-        Run("my id and current link", AddressOf Jobs.IdAndLink)
-        Run("proxy set and removed", AddressOf Jobs.Proxy)
+        Run("my id opens Form22", AddressOf Jobs.MyId)
+        Run("current link opens Form23", AddressOf Jobs.CurrentLink)
+        Run("proxy set", AddressOf Jobs.ProxySet)
+        Run("proxy removed", AddressOf Jobs.ProxyRemove)
         Console.WriteLine(passed & " passed, " & failed & " failed")
+        Forms.Form1.NotifyIcon1.Dispose()
         Environment.Exit(failed)
     End Sub
 End Module
