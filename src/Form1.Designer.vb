@@ -70,7 +70,7 @@ Partial Class Form1
         Me.ПроксиToolStripMenuItem.Name = "ПроксиToolStripMenuItem"
         Me.ПроксиToolStripMenuItem.Text = "Прокси-сервер"
         Me.СсылкиToolStripMenuItem.Name = "СсылкиToolStripMenuItem"
-        Me.СсылкиToolStripMenuItem.Text = "Быстрый доступ к ссылкам"
+        Me.СсылкиToolStripMenuItem.Text = "Ссылки"
         '
         'WebBrowser1
         '

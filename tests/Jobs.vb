@@ -7,6 +7,9 @@ Module Jobs
         Application.DoEvents()
         Check(Forms.Form1.Text.StartsWith("Vkontakte Online"), "Form1 title")
         Check(Forms.Form1.NotifyIcon1.Icon IsNot Nothing, "tray icon")
+        For Each item As ToolStripItem In Forms.Form1.MenuStrip1.Items
+            Check(item.Placement = ToolStripItemPlacement.Main, item.Text & " shown in the menu")
+        Next
     End Sub
 
     Sub Menu()
