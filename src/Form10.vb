@@ -214,7 +214,7 @@ Public Class Form10
             ver2 = Notif.DocumentText()
             ver2 = ver2.Substring(ver2.IndexOf(TextBox6.Text))
             ' 20 is TextBox6's marker length. The offsets in the blocks below (20, 18, 18, 18, 18,
-            ' 18, 17, 17) likewise match their own markers.
+            ' 17, 17) likewise match their own markers.
             ver2 = ver2.Substring(20)
             messages = ver2.Substring(0, ver2.IndexOf("}"))
             If CInt(messages) > messages_count Then

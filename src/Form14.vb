@@ -2,7 +2,7 @@
 ' confirms. The myConfig object mirrors the controls: each TextChanged or CheckedChanged handler
 ' copies its control's value into it, Load replaces it from proxy.xml and pushes its values back
 ' into the controls, and Disposed serializes it to the same file. Because the copy happens on
-' every edit, changes made before Cancel are saved too. An empty port always ends with the
+' every edit, changes made before Cancel are saved too. An empty address always ends with the
 ' checkbox cleared, so the saved state then records the proxy as off.
 Imports System.IO
 Imports System.Xml.Serialization
@@ -40,13 +40,13 @@ Public Class Form14
 
         ' Clearing the checkbox fires checkProxy_CheckedChanged, which stores "False" in myConfig
         ' before the file is written.
-        If textPort.Text = "" Then checkProxy.Checked = False
+        If textAddr.Text = "" Then checkProxy.Checked = False
         DialogResult = Windows.Forms.DialogResult.OK
         Close()
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
-        If textPort.Text = "" Then checkProxy.Checked = False
+        If textAddr.Text = "" Then checkProxy.Checked = False
         DialogResult = Windows.Forms.DialogResult.Cancel
         Close()
     End Sub
@@ -162,6 +162,6 @@ Public Class Form14
 
     Private Sub Form14_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' This also covers closing through the title bar, which bypasses both button handlers.
-        If textPort.Text = "" Then checkProxy.Checked = False
+        If textAddr.Text = "" Then checkProxy.Checked = False
     End Sub
 End Class

@@ -82,7 +82,7 @@ Public Class Form7
         ' Maximum is set before Value so the new value is checked against the current maximum, not
         ' the previous one.
         ProgressBar1.Maximum = CInt(e.MaximumProgress)
-        ProgressBar1.Value = CInt(e.CurrentProgress)
+        ProgressBar1.Value = Math.Max(0, Math.Min(CInt(e.CurrentProgress), ProgressBar1.Maximum))
 
     End Sub
 

@@ -29,10 +29,10 @@ Public Class Form8
     Private Sub LoadMsg()
         If File.Exists("msgs.xml") Then
             Dim serializer As New XmlSerializer(GetType(List(Of PrivateMessage)))
-            Dim sr As New StreamReader("msgs.xml", Encoding.GetEncoding(1251))
-            Me.newmsg = CType(serializer.Deserialize(sr), List(Of PrivateMessage))
-            sr.Close()
-            sr.Dispose()
+            Using sr As New StreamReader("msgs.xml", Encoding.GetEncoding(1251))
+                Me.newmsg = CType(serializer.Deserialize(sr), List(Of PrivateMessage))
+                sr.Close()
+            End Using
             If newmsg.Count > 0 Then
                 For Each message As PrivateMessage In newmsg
                     AddItem(message)
@@ -67,6 +67,7 @@ Public Class Form8
         Dim i As Integer = 0
         Do While i < count
             Dim message As New PrivateMessage
+            If result.IndexOf("<tr class='newRow'") < 0 Then Exit Do
             result = result.Substring(result.IndexOf("<tr class='newRow'"))
             result = result.Substring(result.IndexOf("value = ") + 9)
             message.id = result.Substring(0, result.IndexOf(Chr(34)))
@@ -93,7 +94,7 @@ Public Class Form8
             message.body = rg.Replace(message.body, Chr(13) + Chr(10))
             rg = New Regex("<(.*?)>")
             message.body = rg.Replace(message.body, "")
-            newmsg.Add(message)
+            ListView1.Invoke(New Action(Of PrivateMessage)(AddressOf newmsg.Add), message)
             i += 1
             _Delegate = New DDelegate(AddressOf AddItem)
             ListView1.Invoke(_Delegate, message)
@@ -111,9 +112,12 @@ Public Class Form8
         Dim response As HttpWebResponse = DirectCast(request.GetResponse, HttpWebResponse)
         Dim sr As New StreamReader(response.GetResponseStream, System.Text.Encoding.GetEncoding(1251))
         Dim str As String = CType(sr.ReadToEnd, String)
+        sr.Close()
+        response.Close()
         Dim value As Integer() = Parser(str)
         For count As Integer = 0 To 5
-            If value(count) = Nothing Then
+            If value(count) <= news(count) Then
+                news(count) = value(count)
             ElseIf Not news(count) = value(count) Then
                 i = value(count) - news(count)
                 Select Case count

@@ -98,6 +98,9 @@ Module Jobs
         Catch ex As NullReferenceException
         End Try
         Check(Forms.Form23.Visible AndAlso Forms.Form23.Text = "Текущая ссылка", "Form23 opened")
+        Dim progress = GetType(WebBrowser).GetMethod("OnProgressChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        progress.Invoke(Forms.Form7.WebBrowser1, {New WebBrowserProgressChangedEventArgs(150, 100)})
+        progress.Invoke(Forms.Form7.WebBrowser1, {New WebBrowserProgressChangedEventArgs(-1, 100)})
     End Sub
 
     Sub ProxySet()
@@ -122,6 +125,14 @@ Module Jobs
         f.OK_Button.PerformClick()
         Dim blob = CType(Microsoft.Win32.Registry.CurrentUser.OpenSubKey(settings & "\Connections").GetValue(dialup), Byte())
         Check(blob(8) = 3 AndAlso Encoding.ASCII.GetString(blob, 16, 14) = "127.0.0.1:3128", "connection proxy set")
+        Forms.Form14 = Nothing
+        f = Forms.Form14
+        f.Show()
+        f.cmbConn.Text = "LAN"
+        f.textPort.Text = ""
+        f.OK_Button.PerformClick()
+        Check(CStr(Microsoft.Win32.Registry.CurrentUser.OpenSubKey(settings).GetValue("ProxyServer")) = "127.0.0.1", "LAN proxy set without a port")
+        Check(File.ReadAllText(Application.StartupPath + "\proxy.xml").Contains("<proxy_checked>True"), "proxy.xml records the proxy on")
     End Sub
 
     Sub ProxyRemove()
