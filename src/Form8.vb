@@ -118,7 +118,7 @@ Public Class Form8
         For count As Integer = 0 To 5
             If value(count) <= news(count) Then
                 news(count) = value(count)
-            ElseIf Not news(count) = value(count) Then
+            Else
                 i = value(count) - news(count)
                 Select Case count
                     Case 0
