@@ -54,7 +54,7 @@ Public Class Form10
 
     End Function
 
-    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles web_wall.DocumentCompleted
+    Private Sub web_wall_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles web_wall.DocumentCompleted
         ' If a marker is missing, IndexOf returns -1 and Substring throws. The empty Catch leaves
         ' the field empty so a later load can retry. Each field has its own Try so one failure
         ' does not block the others.
@@ -107,7 +107,7 @@ Public Class Form10
 
     End Sub
 
-    Private Sub WebBrowser1_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles web_wall.Navigating
+    Private Sub web_wall_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles web_wall.Navigating
       ' Set here so web_wall's request carries this agent rather than the one left by another
       ' browser.
       ChangeUserAgent("Mozilla/5.0 (Windows NT 10.0; WOW64) AppleWebKit/537.36 (KHTML, like Gecko) Chrome/58.0.3029.110 Safari/537.36")
@@ -122,11 +122,11 @@ Public Class Form10
         login = vvodret.Substring(0, vvodret.IndexOf(""))
 
     End Sub
-    Private Sub WebBrowser2_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles web_friends.Navigating
+    Private Sub web_friends_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles web_friends.Navigating
         ChangeUserAgent("Mozilla/5.0 (Windows NT 6.3; Win64; x64; rv:70.0) Gecko/20100101 Firefox/70.0")
     End Sub
 
-    Private Sub WebBrowser3_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles podpis.Navigating
+    Private Sub podpis_Navigating(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles podpis.Navigating
         ChangeUserAgent("Mozilla/5.0 (Windows NT 6.3; Win64; x64; rv:70.0) Gecko/20100101 Firefox/70.0")
     End Sub
 
