@@ -48,11 +48,11 @@ Public Class Form10
     ''' The urlmon user agent option applies to the whole process session, not to one browser, so
     ''' each Navigating handler sets it again before its own request goes out.
     ''' </summary>
-    Public Function ChangeUserAgent(ByVal [Agent] As String)
+    Public Sub ChangeUserAgent(ByVal Agent As String)
 
-        UrlMkSetSessionOption(URLMON_OPTION_USERAGENT, [Agent], [Agent].Length, 0)
+        UrlMkSetSessionOption(URLMON_OPTION_USERAGENT, Agent, Agent.Length, 0)
 
-    End Function
+    End Sub
 
     Private Sub web_wall_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles web_wall.DocumentCompleted
         ' If a marker is missing, IndexOf returns -1 and Substring throws. The empty Catch leaves

@@ -3,11 +3,11 @@ Public Class Form11
 
     Private Declare Function UrlMkSetSessionOption Lib "urlmon.dll" (ByVal dwOption As Integer, ByVal pBuffer As String, ByVal dwBufferLength As Integer, ByVal dwReserved As Integer) As Integer
 
-    Public Function ChangeUserAgent(ByVal Agent As String)
+    Public Sub ChangeUserAgent(ByVal Agent As String)
         ' A Declare without Ansi or Unicode passes the string as ANSI, so Agent.Length equals the
         ' byte count for an ASCII agent string.
         UrlMkSetSessionOption(URLMON_OPTION_USERAGENT, Agent, Agent.Length, 0)
-    End Function
+    End Sub
 
 
     Private Sub СпрятатьToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles СпрятатьToolStripMenuItem.Click

@@ -10,12 +10,12 @@ Public Class Form24
 
     End Function
 
-    'Function to change UserAgent
-    Function ChangeUserAgent(Agent As String)
+    'Changes the UserAgent
+    Sub ChangeUserAgent(Agent As String)
         ' The length passed is the character count, which matches the Ansi byte count only while
         ' the agent text is single-byte.
         UrlMkSetSessionOption(URLMON_OPTION_USERAGENT, Agent, Agent.Length, 0)
-    End Function
+    End Sub
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         ProgressBar1.Hide()
         PToolStripMenuItem.Enabled = False

@@ -25,9 +25,9 @@ Public Class Form5
     ''' Passes the agent's length as the buffer size and zero for the reserved argument; the native
     ''' result is discarded.
     ''' </summary>
-    Public Function ChangeUserAgent(ByVal Agent As String)
+    Public Sub ChangeUserAgent(ByVal Agent As String)
         UrlMkSetSessionOption(URLMON_OPTION_USERAGENT, Agent, Agent.Length, 0)
-    End Function
+    End Sub
     ''' <summary>
     ''' Every station button works the same way: a fixed playlist address becomes a Uri and is
     ''' handed to the hidden browser, and nothing here reads the response.

@@ -7,11 +7,11 @@ Public Class Form7
 
     Const URLMON_OPTION_USERAGENT = &H10000001
 
-    Public Function ChangeUserAgent(ByVal Agent As String)
+    Public Sub ChangeUserAgent(ByVal Agent As String)
         ' The string is passed as ANSI, so its character count equals its byte length for an ASCII
         ' agent such as "Mozilla/5.0".
         UrlMkSetSessionOption(URLMON_OPTION_USERAGENT, Agent, Agent.Length, 0)
-    End Function
+    End Sub
 
     Private Sub ТекущаяСсылкаToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ТекущаяСсылкаToolStripMenuItem.Click
 

@@ -11,9 +11,9 @@ Public Class Form9
          ByVal pBuffer As String, ByVal dwBufferLength As Integer, _
          ByVal dwReserved As Integer) As Integer
     End Function
-    Public Function ChangeUserAgent(ByVal Agent As String)
+    Public Sub ChangeUserAgent(ByVal Agent As String)
         UrlMkSetSessionOption(URLMON_OPTION_USERAGENT, Agent, Agent.Length, 0)
-    End Function
+    End Sub
     Private Sub СпрятатьToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles СпрятатьToolStripMenuItem.Click
         Me.Hide()
     End Sub
