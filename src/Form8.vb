@@ -111,7 +111,7 @@ Public Class Form8
         request.Headers.Add(HttpRequestHeader.Cookie, WebBrowser1.Document.Cookie)
         Dim response As HttpWebResponse = DirectCast(request.GetResponse, HttpWebResponse)
         Dim sr As New StreamReader(response.GetResponseStream, System.Text.Encoding.GetEncoding(1251))
-        Dim str As String = CType(sr.ReadToEnd, String)
+        Dim str As String = sr.ReadToEnd
         sr.Close()
         response.Close()
         Dim value As Integer() = Parser(str)
@@ -164,7 +164,7 @@ Public Class Form8
                         Form1.NotifyIcon1.ShowBalloonTip(20)
                     Case 4
                         With Form1.NotifyIcon1
-                            Form1.NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                            .BalloonTipIcon = ToolTipIcon.Info
                             .BalloonTipText = "Появилось " + i.ToString + " нового видео"
                             .BalloonTipTitle = "Новое видео"
                         End With
@@ -186,7 +186,7 @@ Public Class Form8
         Dim mc As MatchCollection = reg.Matches(str)
         Dim value(5) As Integer
         For i As Integer = 0 To mc.Count - 1
-            value(i) = Convert.ToInt32(mc(i).Value.Split(CChar("="))(1))
+            value(i) = Convert.ToInt32(mc(i).Value.Split("="c)(1))
         Next
         Return value
     End Function
@@ -222,17 +222,16 @@ Public Class Form8
         WebBrowser1.Refresh()
     End Sub
     Private Function DirtyText(ByVal str As String) As String
-        Dim s As String = str
         Dim ret As String = ""
-        For i As Integer = 0 To s.Length - 1
-            If s(i) = Chr(13) Then
+        For i As Integer = 0 To str.Length - 1
+            If str(i) = Chr(13) Then
                 ret += "%0d"
-            ElseIf s(i) = Chr(10) Then
+            ElseIf str(i) = Chr(10) Then
                 ret += "%0a"
-            ElseIf (s(i) >= "а" And s(i) <= "я" Or s(i) >= "А" And s(i) <= "Я") Then
-                ret += "%" + Convert.ToString((Convert.ToInt32(s(i)) - 848), 16)
+            ElseIf (str(i) >= "а" And str(i) <= "я" Or str(i) >= "А" And str(i) <= "Я") Then
+                ret += "%" + Convert.ToString((Convert.ToInt32(str(i)) - 848), 16)
             Else
-                ret += "%" + Convert.ToString(Convert.ToInt32(s(i)), 16)
+                ret += "%" + Convert.ToString(Convert.ToInt32(str(i)), 16)
             End If
         Next
         Return ret
