@@ -76,19 +76,19 @@ Public Class Form24
         Label1.Visible = True
         ' Bold marks the active mode. The designer makes Off bold at start to match the default
         ' address.
-        Dim OnFont As New Font(OnToolStripMenuItem.Font, FontStyle.Bold)
-        OnToolStripMenuItem.Font = OnFont
-        Dim OffFont As New Font(OffToolStripMenuItem.Font, FontStyle.Regular)
-        OffToolStripMenuItem.Font = OffFont
+        Dim boldFont As New Font(OnToolStripMenuItem.Font, FontStyle.Bold)
+        OnToolStripMenuItem.Font = boldFont
+        Dim regularFont As New Font(OffToolStripMenuItem.Font, FontStyle.Regular)
+        OffToolStripMenuItem.Font = regularFont
     End Sub
 
     Private Sub OffToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OffToolStripMenuItem.Click
         WebBrowser1.Navigate("https://facebook.com/")
         Label1.Visible = False
-        Dim OnFont As New Font(OffToolStripMenuItem.Font, FontStyle.Bold)
-        OffToolStripMenuItem.Font = OnFont
-        Dim OffFont As New Font(OnToolStripMenuItem.Font, FontStyle.Regular)
-        OnToolStripMenuItem.Font = OffFont
+        Dim boldFont As New Font(OffToolStripMenuItem.Font, FontStyle.Bold)
+        OffToolStripMenuItem.Font = boldFont
+        Dim regularFont As New Font(OnToolStripMenuItem.Font, FontStyle.Regular)
+        OnToolStripMenuItem.Font = regularFont
     End Sub
 
     Private Sub WebBrowser1_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles WebBrowser1.Navigating

@@ -76,20 +76,20 @@ Public Class Form9
         Label1.Visible = True
         ' The active mode is shown in bold and the other in regular, so exactly one of On and Off
         ' is bold at a time.
-        Dim font As New Font(OnToolStripMenuItem.Font, FontStyle.Bold)
-        OnToolStripMenuItem.Font = font
-        Dim font1 As New Font(OffToolStripMenuItem.Font, FontStyle.Regular)
-        OffToolStripMenuItem.Font = font1
+        Dim boldFont As New Font(OnToolStripMenuItem.Font, FontStyle.Bold)
+        OnToolStripMenuItem.Font = boldFont
+        Dim regularFont As New Font(OffToolStripMenuItem.Font, FontStyle.Regular)
+        OffToolStripMenuItem.Font = regularFont
 
     End Sub
 
     Private Sub OffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OffToolStripMenuItem.Click
         WebBrowser1.Navigate("http://my.mail.ru/")
         Label1.Visible = False
-        Dim font As New Font(OffToolStripMenuItem.Font, FontStyle.Bold)
-        OffToolStripMenuItem.Font = font
-        Dim font1 As New Font(OnToolStripMenuItem.Font, FontStyle.Regular)
-        OnToolStripMenuItem.Font = font1
+        Dim boldFont As New Font(OffToolStripMenuItem.Font, FontStyle.Bold)
+        OffToolStripMenuItem.Font = boldFont
+        Dim regularFont As New Font(OnToolStripMenuItem.Font, FontStyle.Regular)
+        OnToolStripMenuItem.Font = regularFont
     End Sub
 
 
