@@ -1,5 +1,4 @@
 Imports System.Net
-Imports System.Xml
 Imports System.Xml.Serialization
 Imports System.IO
 Imports System.Text.RegularExpressions
@@ -70,8 +69,8 @@ Public Class Form8
             If result.IndexOf("<tr class='newRow'") < 0 Then Exit Do
             result = result.Substring(result.IndexOf("<tr class='newRow'"))
             result = result.Substring(result.IndexOf("value = ") + 9)
-            message.id = result.Substring(0, result.IndexOf(Chr(34)))
-            result = result.Substring(result.IndexOf("<td class=" + Chr(34) + "messageFrom" + Chr(34) + ">"))
+            message.id = result.Substring(0, result.IndexOf(ControlChars.Quote))
+            result = result.Substring(result.IndexOf("<td class=""messageFrom"">"))
             result = result.Substring(result.IndexOf("<a href="))
             result = result.Substring(result.IndexOf(">") + 1)
             message.from = result.Substring(0, result.IndexOf("<"))
@@ -91,7 +90,7 @@ Public Class Form8
             body = body.Substring(body.IndexOf(">") + 1)
             message.body = body.Substring(0, body.IndexOf("</div>"))
             Dim rg As New Regex("<br>")
-            message.body = rg.Replace(message.body, Chr(13) + Chr(10))
+            message.body = rg.Replace(message.body, ControlChars.CrLf)
             rg = New Regex("<(.*?)>")
             message.body = rg.Replace(message.body, "")
             ListView1.Invoke(New Action(Of PrivateMessage)(AddressOf newmsg.Add), message)
@@ -224,9 +223,9 @@ Public Class Form8
     Private Function DirtyText(ByVal str As String) As String
         Dim ret As String = ""
         For i As Integer = 0 To str.Length - 1
-            If str(i) = Chr(13) Then
+            If str(i) = ControlChars.Cr Then
                 ret += "%0d"
-            ElseIf str(i) = Chr(10) Then
+            ElseIf str(i) = ControlChars.Lf Then
                 ret += "%0a"
             ElseIf (str(i) >= "а" And str(i) <= "я" Or str(i) >= "А" And str(i) <= "Я") Then
                 ret += "%" + Convert.ToString((Convert.ToInt32(str(i)) - 848), 16)

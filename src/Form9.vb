@@ -1,6 +1,4 @@
-Imports System.Windows.Forms
 Imports System.Runtime.InteropServices
-Imports System.Resources
 Public Class Form9
     ''' <summary>
     ''' urlmon session option that sets the user agent string for this process.
