@@ -30,7 +30,6 @@ Public Class Form8
             Dim serializer As New XmlSerializer(GetType(List(Of PrivateMessage)))
             Using sr As New StreamReader("msgs.xml", Encoding.GetEncoding(1251))
                 Me.newmsg = CType(serializer.Deserialize(sr), List(Of PrivateMessage))
-                sr.Close()
             End Using
             If newmsg.Count > 0 Then
                 For Each message As PrivateMessage In newmsg
